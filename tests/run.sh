@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs all tests. Needs an X display (see README.md).
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/Tests.vbproj
+export MONO_IOMAP=all
+mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    tests/bin/Debug/net48/Tests.dll -parallel none -noappdomain
