@@ -11,14 +11,27 @@ Friend Module Helpers
     ''' as the program's start does.
     ''' </summary>
     Function StartForm1(ByVal inipath As String) As JallaTro.Form1
-        If App.Forms.m_Form1 IsNot Nothing Then App.Forms.m_Form1.Close()
-        App.Forms.Form1 = Nothing
+        CloseForm1()
         Dim f As JallaTro.Form1 = App.Forms.Form1
         f.inipath = inipath
         f.Show()
         Application.DoEvents()
         Return f
     End Function
+
+    ''' <summary>Hands Form1's hook procedure key events: a virtual-key code is a key-down, its negative a key-up.</summary>
+    Sub Press(ByVal f As JallaTro.Form1, ByVal ParamArray events As Integer())
+        For Each vk As Integer In events
+            Dim k As New JallaTro.Form1.KBDLLHOOKSTRUCT With {.vkCode = Math.Abs(vk)}
+            f.KeyboardProc(0, New IntPtr(If(vk > 0, &H100, &H101)), k)
+        Next
+    End Sub
+
+    ''' <summary>Closes Form1 as the program's exit does, so that no tray icon outlives the display.</summary>
+    Sub CloseForm1()
+        If App.Forms.m_Form1 IsNot Nothing Then App.Forms.m_Form1.Close()
+        App.Forms.Form1 = Nothing
+    End Sub
 
     Function ConfigFile(ByVal ParamArray lines() As String) As String
         Dim path As String = IO.Path.GetTempFileName()
@@ -47,5 +60,52 @@ Friend Module Helpers
             action()
         End Using
         Return count
+    End Function
+End Module
+
+''' <summary>Each test of the forms ends with Form1 closed.</summary>
+Public MustInherit Class FormTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseForm1()
+    End Sub
+End Class
+
+''' <summary>
+''' Runs the program itself, with the Windows stand-in, on a config file beside it.
+''' </summary>
+Friend Module Program
+
+    ''' <summary>
+    ''' Starts the program with these config lines, writes the input lines to its standard input
+    ''' and returns what it printed until the stand-in reports every key as handled.
+    ''' </summary>
+    Function RunProgram(ByVal config As String(), ByVal ParamArray input As String()) As String
+        Dim exe As String = GetType(JallaTro.Form1).Assembly.Location
+        IO.File.WriteAllLines(IO.Path.ChangeExtension(exe, ".ini"), config)
+        Dim info As New ProcessStartInfo("mono", """" & exe & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True,
+            .StandardOutputEncoding = Text.Encoding.UTF8}
+        Dim output As New Text.StringBuilder
+        Using p As Process = Process.Start(info)
+            For Each line As String In input
+                p.StandardInput.WriteLine(line)
+            Next
+            p.StandardInput.Flush()
+            Dim keys As Integer = input.Count(Function(l) Not l.StartsWith("focus"))
+            Do While keys > 0
+                Dim read = p.StandardOutput.ReadLineAsync()
+                If Not read.Wait(30000) OrElse read.Result Is Nothing Then Exit Do
+                output.AppendLine(read.Result)
+                If read.Result.StartsWith("in ") Then keys -= 1
+            Loop
+            p.Kill()
+        End Using
+        Return output.ToString()
+    End Function
+
+    Function Lines(ByVal ParamArray text As String()) As String
+        Return String.Join(Environment.NewLine, text) & Environment.NewLine
     End Function
 End Module

@@ -1,4 +1,5 @@
 Public Class SettingsTests
+    Inherits FormTests
 
     <Fact>
     Public Sub Form1ReadsTheConfigFileIntoItsMembers()
