@@ -40,7 +40,7 @@ Friend Module Helpers
     End Function
 
     Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
     ''' <summary>
@@ -63,12 +63,18 @@ Friend Module Helpers
     End Function
 End Module
 
-''' <summary>Each test of the forms ends with Form1 closed.</summary>
+''' <summary>Each test of the forms ends with the program's forms closed and its culture as before.</summary>
 Public MustInherit Class FormTests
     Implements IDisposable
 
+    Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Close()
+        Next
         CloseForm1()
+        Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
 End Class
 
