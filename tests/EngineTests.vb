@@ -78,6 +78,12 @@ Public Class EngineTests
     End Sub
 
     <Fact>
+    Public Sub HookIsInstalledAgainEveryReloadTimerSeconds()
+        Assert.Equal(Lines("out char down x", "out char up x", "in down 65 swallowed"),
+                     RunProgram({"A//x//*//String//True//100//", "", "ReloadTimer:1"}, "wait 2500", "down 65"))
+    End Sub
+
+    <Fact>
     Public Sub KanaModeIsSwallowedOnlyWhenDisabled()
         Assert.Equal(Lines("in down 21 swallowed", "in up 21 passed", "in down 25 passed"),
                      RunProgram(Settings, "down 21", "up 21", "down 25"))

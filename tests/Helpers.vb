@@ -85,7 +85,8 @@ Friend Module Program
 
     ''' <summary>
     ''' Starts the program with these config lines, writes the input lines to its standard input
-    ''' and returns what it printed until the stand-in reports every key as handled.
+    ''' ("wait MS" pauses instead) and returns what it printed until the stand-in reports every key
+    ''' as handled.
     ''' </summary>
     Function RunProgram(ByVal config As String(), ByVal ParamArray input As String()) As String
         Dim exe As String = GetType(JallaTro.Form1).Assembly.Location
@@ -96,10 +97,14 @@ Friend Module Program
         Dim output As New Text.StringBuilder
         Using p As Process = Process.Start(info)
             For Each line As String In input
-                p.StandardInput.WriteLine(line)
+                If line.StartsWith("wait ") Then
+                    Threading.Thread.Sleep(CInt(line.Substring(5)))
+                Else
+                    p.StandardInput.WriteLine(line)
+                    p.StandardInput.Flush()
+                End If
             Next
-            p.StandardInput.Flush()
-            Dim keys As Integer = input.Count(Function(l) Not l.StartsWith("focus"))
+            Dim keys As Integer = input.Count(Function(l) l.StartsWith("down") Or l.StartsWith("up"))
             Do While keys > 0
                 Dim read = p.StandardOutput.ReadLineAsync()
                 If Not read.Wait(30000) OrElse read.Result Is Nothing Then Exit Do
