@@ -67,11 +67,7 @@ Public Class DoformTests
         Try
             Dim d = OpenDonation("en-US")
             Raise(d.lnkOpenFileLocation, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(d.lnkOpenFileLocation.Links(0)))
-            Dim waited = 0
-            Do Until IO.File.Exists(folder & "/asked") OrElse waited > 100
-                Threading.Thread.Sleep(100)
-                waited += 1
-            Loop
+            WaitForFile(folder & "/asked")
             Assert.Equal("/select, " & AppDomain.CurrentDomain.BaseDirectory & App.Forms.Form1.exe_name & ".exe",
                          IO.File.ReadAllText(folder & "/asked").TrimEnd())
         Finally

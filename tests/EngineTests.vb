@@ -34,12 +34,7 @@ Public Class EngineTests
         IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch """ & folder & "/started""" & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
         Assert.Equal(Lines("in down 118 swallowed"), RunProgram({"F7//" & script & "//*//Run//True//100//"}, "down 118"))
-        Dim waited = 0
-        Do Until IO.File.Exists(IO.Path.Combine(folder, "started")) OrElse waited > 100
-            Threading.Thread.Sleep(100)
-            waited += 1
-        Loop
-        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "started")))
+        Assert.True(WaitForFile(IO.Path.Combine(folder, "started")))
     End Sub
 
     <Fact>
@@ -108,6 +103,5 @@ Public Class EngineTests
         s.rd1ReplaceKey.Checked = True
         Press(f, 160, 66, -66, -160)
         Assert.Equal("LShiftKey+B", s.txtReplaceKey.Text)
-        s.Close()
     End Sub
 End Class

@@ -39,6 +39,15 @@ Friend Module Helpers
         Return path
     End Function
 
+    ''' <summary>Waits up to ten seconds for a file that a started process writes; true once it exists.</summary>
+    Function WaitForFile(ByVal path As String) As Boolean
+        For waited As Integer = 0 To 100
+            If IO.File.Exists(path) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
     Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub

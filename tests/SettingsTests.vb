@@ -64,7 +64,6 @@ Public Class SettingsTests
         s.txtReplaceKey.Text = IO.Path.GetTempPath()
         Assert.Equal(0, WithModal(AddressOf s.btnAddProcess.PerformClick, Sub(box) box.Close()))
         Assert.Equal("Run", s.dgv.Rows(0).Cells(3).Value)
-        s.Close()
     End Sub
 
     <Fact>
@@ -78,7 +77,6 @@ Public Class SettingsTests
         s.dgv.Rows(1).Selected = True
         Raise(s.dgv, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal({"F1", "F3"}, {s.dgv.Rows(0).Cells(0).Value, s.dgv.Rows(1).Cells(0).Value})
-        s.Close()
     End Sub
 
     <Fact>
@@ -103,6 +101,5 @@ Public Class SettingsTests
         Assert.Equal("F2 b", loaded)
         Assert.Equal({"F9", "notepad", "*", "Run", "False", "5", "edited"},
                      s.dgv.Rows(1).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
-        s.Close()
     End Sub
 End Class
