@@ -125,7 +125,7 @@ Public Class Form2Setting
         ElseIf rd2AutomaticText.Checked = True Then
             ' Each rule is saved as one file line, so line breaks in typed text are stored as "||"
             ' to keep the rule on a single line.
-            dgv.Rows.Add(txtPressKey.Text, Replace(txtReplaceKey.Text, vbCrLf, "||"), txtProcess.Text, OpName, chkCombineKey.Checked, nmInterval.Value, txtComment.Text)
+            dgv.Rows.Add(txtPressKey.Text, String.Join("||", txtReplaceKey.Lines), txtProcess.Text, OpName, chkCombineKey.Checked, nmInterval.Value, txtComment.Text)
         Else
             dgv.Rows.Add(txtPressKey.Text, txtReplaceKey.Text, txtProcess.Text, OpName, chkCombineKey.Checked, nmInterval.Value, txtComment.Text)
         End If

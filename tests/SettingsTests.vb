@@ -31,7 +31,7 @@ Public Class SettingsTests
         s.btnAddProcess.PerformClick()
         s.rd2AutomaticText.Checked = True
         s.txtPressKey.Text = "F2"
-        s.txtReplaceKey.Text = "one" & vbCrLf & "two"
+        s.txtReplaceKey.Text = "one" & vbLf & "two"
         s.btnAddProcess.PerformClick()
         s.rd5MouseClick.Checked = True
         s.txtPressKey.Text = "F3"
