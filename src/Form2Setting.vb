@@ -172,8 +172,9 @@ Public Class Form2Setting
 
 
                 ' Fields are joined with "//" in grid column order, giving seven fields per rule
-                ' line.
-                sw.WriteLine(String.Join("//", alist.ToArray()))
+                ' line. "%" and "/" inside a field are written as "%25" and "%2F", so a web address
+                ' or any other "//" in a field cannot split the line into more fields.
+                sw.WriteLine(String.Join("//", alist.Select(Function(f) Replace(Replace(f, "%", "%25"), "/", "%2F"))))
             Next
 
             ' Blank lines end the rule block before the key:value settings.

@@ -13,6 +13,7 @@ Imports System.Text.RegularExpressions
 Public Class doform
     Inherits System.Windows.Forms.Form
 
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
 
     ''' <summary>
     ''' Returns the MD5 of the file as 32 lowercase hex characters. It throws if the file cannot be
@@ -124,6 +125,9 @@ Public Class doform
         bm = My.Resources.Resources.imgAbout
         Dim hIcon As IntPtr = bm.GetHicon()
         Me.Icon = Icon.FromHandle(hIcon)
+        ' Icon.FromHandle does not own the handle, so it is destroyed with the window.
+        bm.Dispose()
+        AddHandler Me.Disposed, Sub() DestroyIcon(hIcon)
         pboxKakao.Image = My.Resources.qr1kakaopay
         pboxToss.Image = My.Resources.qr2toss
         pboxPaypal.Image = My.Resources.qr3paypal

@@ -8,6 +8,7 @@
  * program injects is printed on standard output as a line starting with "out", and injected keys
  * pass through the hooks flagged as injected.
  */
+#include <dlfcn.h>
 #include <pthread.h>
 #include <stdint.h>
 #include <stdio.h>
@@ -169,4 +170,11 @@ int GetCursorPos(POINT *point)
 {
     *point = cursor;
     return 1;
+}
+
+/* Under Mono an icon handle from Bitmap.GetHicon is a libgdiplus image, so it is freed there. */
+int DestroyIcon(void *icon)
+{
+    int (*dispose)(void *) = (int (*)(void *))dlsym(dlopen("libgdiplus.so.0", RTLD_LAZY), "GdipDisposeImage");
+    return dispose(icon) == 0;
 }

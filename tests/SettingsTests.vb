@@ -31,7 +31,7 @@ Public Class SettingsTests
         s.btnAddProcess.PerformClick()
         s.rd2AutomaticText.Checked = True
         s.txtPressKey.Text = "F2"
-        s.txtReplaceKey.Text = "one" & vbLf & "two"
+        s.txtReplaceKey.Text = "one" & vbLf & "http://two"
         s.btnAddProcess.PerformClick()
         s.rd5MouseClick.Checked = True
         s.txtPressKey.Text = "F3"
@@ -45,7 +45,7 @@ Public Class SettingsTests
 
         Dim f = StartForm1(path)
         Assert.Equal({"LControlKey+A", "LShiftKey+B", "*", "Key", "True", "100", ""}, f.cfgArray(0))
-        Assert.Equal({"F2", "one||two", "*", "String", "True", "100", ""}, f.cfgArray(1))
+        Assert.Equal({"F2", "one||http://two", "*", "String", "True", "100", ""}, f.cfgArray(1))
         Assert.Equal({"F3", "120.45", "*", "RClick", "True", "100", ""}, f.cfgArray(2))
         Assert.Equal("F12", f.ToggleKey)
     End Sub
