@@ -231,8 +231,8 @@ Public Class doform
 
         w = System.Text.RegularExpressions.Regex.Match(lnkWooriBank.Text, "010")
         If w.Success Then
-            Console.WriteLine("010 " & index)
             index = w.Index
+            Console.WriteLine("010 " & index)
             lnkWooriBank.LinkArea = New LinkArea(index, lnkWooriBank.Text.Length)
         End If
 
