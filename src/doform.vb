@@ -67,37 +67,37 @@ Public Class doform
 
         Return localTime
     End Function
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
+    Private Sub lnkPaypal_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPaypal.LinkClicked
 
         ' The whole label text is opened as a URL, so this label must hold nothing but the link.
         Process.Start(lnkPaypal.Text)
         lnkPaypal.LinkVisited = True
         lnkPaypal.VisitedLinkColor = Color.Black
     End Sub
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
+    Private Sub lnkKakaoID_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoID.LinkClicked
         Clipboard.SetText(lnkKakaoID.Text.Substring(lnkKakaoID.LinkArea.Start, lnkKakaoID.LinkArea.Length - lnkKakaoID.LinkArea.Start))
         lnkKakaoID.LinkVisited = True
         lnkKakaoID.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
+    Private Sub lnkKakaoBank_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKakaoBank.LinkClicked
         ' Dashes are stripped so that only digits are copied: "3333-00-0000000" becomes
         ' "3333000000000".
         Clipboard.SetText(Replace(lnkKakaoBank.Text.Substring(lnkKakaoBank.LinkArea.Start, lnkKakaoBank.LinkArea.Length - lnkKakaoBank.LinkArea.Start), "-", ""))
         lnkKakaoBank.LinkVisited = True
         lnkKakaoBank.VisitedLinkColor = Color.Black
     End Sub
-    Private Sub LinkLabelf3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKbank.LinkClicked
+    Private Sub lnkKbank_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKbank.LinkClicked
         Clipboard.SetText(Replace(lnkKbank.Text.Substring(lnkKbank.LinkArea.Start, lnkKbank.LinkArea.Length - lnkKbank.LinkArea.Start), "-", ""))
         lnkKbank.LinkVisited = True
         lnkKbank.VisitedLinkColor = Color.Black
     End Sub
-    Private Sub LinkLabelf3f_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTossBank.LinkClicked
+    Private Sub lnkTossBank_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTossBank.LinkClicked
         Clipboard.SetText(Replace(lnkTossBank.Text.Substring(lnkTossBank.LinkArea.Start, lnkTossBank.LinkArea.Length - lnkTossBank.LinkArea.Start), "-", ""))
         lnkTossBank.LinkVisited = True
         lnkTossBank.VisitedLinkColor = Color.Black
     End Sub
-    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
+    Private Sub lnkWooriBank_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWooriBank.LinkClicked
         Clipboard.SetText(Replace(lnkWooriBank.Text.Substring(lnkWooriBank.LinkArea.Start, lnkWooriBank.LinkArea.Length - lnkWooriBank.LinkArea.Start), "-", ""))
         lnkWooriBank.LinkVisited = True
         lnkWooriBank.VisitedLinkColor = Color.Black
@@ -281,33 +281,33 @@ Public Class doform
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkUrlCopy.LinkClicked
+    Private Sub lnkUrlCopy_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkUrlCopy.LinkClicked
         Clipboard.SetText("https://qr.kakaopay.example/donation")
         lnkUrlCopy.LinkVisited = True
         lnkUrlCopy.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked_2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkYoutube.LinkClicked
+    Private Sub lnkYoutube_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkYoutube.LinkClicked
         ' Everything from the "https" match to the end is passed on as the URL.
         Process.Start(lnkYoutube.Text.Substring(lnkYoutube.LinkArea.Start, lnkYoutube.Text.Length - lnkYoutube.LinkArea.Start))
         lnkYoutube.LinkVisited = True
         lnkYoutube.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabel1_fLinkClicked_2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNaverblog.LinkClicked
+    Private Sub lnkNaverblog_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNaverblog.LinkClicked
         Process.Start(lnkNaverblog.Text.Substring(lnkNaverblog.LinkArea.Start, lnkNaverblog.Text.Length - lnkNaverblog.LinkArea.Start))
 
         lnkNaverblog.LinkVisited = True
         lnkNaverblog.VisitedLinkColor = Color.Black
     End Sub
 
-    Private Sub LinkLabels1_LinkClicked_2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTistoryblog.LinkClicked
+    Private Sub lnkTistoryblog_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTistoryblog.LinkClicked
         Process.Start(lnkTistoryblog.Text.Substring(lnkTistoryblog.LinkArea.Start, lnkTistoryblog.Text.Length - lnkTistoryblog.LinkArea.Start))
         lnkTistoryblog.LinkVisited = True
         lnkTistoryblog.VisitedLinkColor = Color.Black
 
     End Sub
-    Private Sub LinkLabelsd1_LinkClicked_2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMD5.LinkClicked
+    Private Sub lnkMD5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMD5.LinkClicked
         ' The hash is escaped before it goes into the query string of the search URL.
         Dim strFilename As [String] = lnkMD5.Text.Substring(lnkMD5.LinkArea.Start, lnkMD5.Text.Length - lnkMD5.LinkArea.Start)
         strFilename = Uri.EscapeDataString(strFilename)
@@ -316,7 +316,7 @@ Public Class doform
         lnkMD5.VisitedLinkColor = Color.Black
 
     End Sub
-    Private Sub LinkLabddelsd1_LinkClicked_2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkExename.LinkClicked
+    Private Sub lnkExename_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkExename.LinkClicked
         Dim strFilename As [String] = lnkExename.Text.Substring(lnkExename.LinkArea.Start, lnkExename.Text.Length - lnkExename.LinkArea.Start)
         strFilename = Uri.EscapeDataString(strFilename)
         Process.Start("https://www.google.com/search?q=" & strFilename)
@@ -324,7 +324,7 @@ Public Class doform
         lnkExename.VisitedLinkColor = Color.Black
 
     End Sub
-    Private Sub LinkLabel1_LinkClicked_3(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' The same URL is both opened and copied, so it is still available if the browser does not
         ' handle it.
         Process.Start("https://openchat.example/room")
@@ -348,7 +348,7 @@ Public Class doform
         Next
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         ' Only the fixed string is copied to the clipboard; nothing is launched.
         Clipboard.SetText("supertoss://send?amount=0&bank=%ED%86%A0%EC%8A%A4%EB%B1%85%ED%81%AC&accountNo=100000000000&origin=qr")
 
@@ -361,7 +361,7 @@ Public Class doform
 
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOpenFileLocation.LinkClicked
+    Private Sub lnkOpenFileLocation_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOpenFileLocation.LinkClicked
         ' The name gets ".exe" appended, so exe_name is expected without an extension. The quotes
         ' keep a path with spaces as one /select argument.
         Process.Start("explorer.exe", "/select, """ & System.AppDomain.CurrentDomain.BaseDirectory & Form1.exe_name & ".exe""")
