@@ -6,7 +6,7 @@ Public Class Form2Setting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2Setting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'If Current Culture is ko-KR, Set Korean UI 
         If System.Globalization.CultureInfo.CurrentCulture.Name = "ko-KR" Then
@@ -62,7 +62,7 @@ Public Class Form2Setting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddProcess.Click
+    Private Sub btnAddProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddProcess.Click
 
         If txtProcess.Text = "" Then
             txtProcess.Text = "*"
@@ -139,7 +139,7 @@ Public Class Form2Setting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveClose.Click
+    Private Sub btnSaveClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveClose.Click
 
 
         Try
@@ -222,7 +222,7 @@ Public Class Form2Setting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub dgv_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgv.KeyDown
+    Private Sub dgv_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgv.KeyDown
         If e.KeyCode = Keys.Delete Then
 
             Try
