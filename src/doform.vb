@@ -309,17 +309,17 @@ Public Class doform
     End Sub
     Private Sub lnkMD5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMD5.LinkClicked
         ' The hash is escaped before it goes into the query string of the search URL.
-        Dim strFilename As [String] = lnkMD5.Text.Substring(lnkMD5.LinkArea.Start, lnkMD5.Text.Length - lnkMD5.LinkArea.Start)
-        strFilename = Uri.EscapeDataString(strFilename)
-        Process.Start("https://www.google.com/search?q=" & strFilename)
+        Dim strQuery As String = lnkMD5.Text.Substring(lnkMD5.LinkArea.Start, lnkMD5.Text.Length - lnkMD5.LinkArea.Start)
+        strQuery = Uri.EscapeDataString(strQuery)
+        Process.Start("https://www.google.com/search?q=" & strQuery)
         lnkMD5.LinkVisited = True
         lnkMD5.VisitedLinkColor = Color.Black
 
     End Sub
     Private Sub lnkExename_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkExename.LinkClicked
-        Dim strFilename As [String] = lnkExename.Text.Substring(lnkExename.LinkArea.Start, lnkExename.Text.Length - lnkExename.LinkArea.Start)
-        strFilename = Uri.EscapeDataString(strFilename)
-        Process.Start("https://www.google.com/search?q=" & strFilename)
+        Dim strQuery As String = lnkExename.Text.Substring(lnkExename.LinkArea.Start, lnkExename.Text.Length - lnkExename.LinkArea.Start)
+        strQuery = Uri.EscapeDataString(strQuery)
+        Process.Start("https://www.google.com/search?q=" & strQuery)
         lnkExename.LinkVisited = True
         lnkExename.VisitedLinkColor = Color.Black
 
