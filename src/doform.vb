@@ -151,7 +151,7 @@ Public Class doform
 
         ImageList1.Images.Add("5", My.Resources.imgAbout)
         TabControl1.TabPages(5).ImageKey = 5
-        ImageList1.Images.Add("6", My.Resources.imdCoding)
+        ImageList1.Images.Add("6", My.Resources.imgCoding)
         TabControl1.TabPages(6).ImageKey = 6
 
 

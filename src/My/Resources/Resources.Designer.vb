@@ -43,9 +43,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property imdCoding() As System.Drawing.Bitmap
+        Friend ReadOnly Property imgCoding() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("imdCoding", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("imgCoding", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
